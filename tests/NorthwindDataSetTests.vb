@@ -140,7 +140,8 @@ Public Class NorthwindDataSetTests
         Assert.Equal({"Davolio", "Fuller"}, names)
         ds.NWEmployees.RemoveNWEmployeesRow(ds.NWEmployees(0))
         ds.NWOrders1997.RemoveNWOrders1997Row(ds.NWOrders1997(1))
-        Assert.Equal(1, ds.NWEmployees.Count + ds.NWOrders1997.Count - 1)
+        Assert.Equal(1, ds.NWEmployees.Count)
+        Assert.Equal(1, ds.NWOrders1997.Count)
         Assert.Equal("Fuller", ds.NWEmployees(0).LastName)
         Assert.Equal("Chai", ds.NWOrders1997(0).ProductName)
     End Sub
@@ -151,14 +152,15 @@ Public Class NorthwindDataSetTests
         Dim seen As New List(Of String)
         Dim employee As NorthwindDataSet.NWEmployeesRow = Nothing
         Dim order As NorthwindDataSet.NWOrders1997Row = Nothing
-        AddHandler ds.NWEmployees.NWEmployeesRowChanging, Sub(s, e) seen.Add("EmployeeChanging " & e.Action.ToString() & (e.Row Is employee).ToString())
-        AddHandler ds.NWEmployees.NWEmployeesRowChanged, Sub(s, e) seen.Add("EmployeeChanged " & e.Action.ToString() & (e.Row Is employee).ToString())
-        AddHandler ds.NWEmployees.NWEmployeesRowDeleting, Sub(s, e) seen.Add("EmployeeDeleting " & e.Action.ToString() & (e.Row Is employee).ToString())
-        AddHandler ds.NWEmployees.NWEmployeesRowDeleted, Sub(s, e) seen.Add("EmployeeDeleted " & e.Action.ToString() & (e.Row Is employee).ToString())
-        AddHandler ds.NWOrders1997.NWOrders1997RowChanging, Sub(s, e) seen.Add("OrderChanging " & e.Action.ToString() & (e.Row Is order).ToString())
-        AddHandler ds.NWOrders1997.NWOrders1997RowChanged, Sub(s, e) seen.Add("OrderChanged " & e.Action.ToString() & (e.Row Is order).ToString())
-        AddHandler ds.NWOrders1997.NWOrders1997RowDeleting, Sub(s, e) seen.Add("OrderDeleting " & e.Action.ToString() & (e.Row Is order).ToString())
-        AddHandler ds.NWOrders1997.NWOrders1997RowDeleted, Sub(s, e) seen.Add("OrderDeleted " & e.Action.ToString() & (e.Row Is order).ToString())
+        Dim note = Sub(name As String, action As DataRowAction, isRow As Boolean) seen.Add(name & " " & action.ToString() & isRow.ToString())
+        AddHandler ds.NWEmployees.NWEmployeesRowChanging, Sub(s, e) note("EmployeeChanging", e.Action, e.Row Is employee)
+        AddHandler ds.NWEmployees.NWEmployeesRowChanged, Sub(s, e) note("EmployeeChanged", e.Action, e.Row Is employee)
+        AddHandler ds.NWEmployees.NWEmployeesRowDeleting, Sub(s, e) note("EmployeeDeleting", e.Action, e.Row Is employee)
+        AddHandler ds.NWEmployees.NWEmployeesRowDeleted, Sub(s, e) note("EmployeeDeleted", e.Action, e.Row Is employee)
+        AddHandler ds.NWOrders1997.NWOrders1997RowChanging, Sub(s, e) note("OrderChanging", e.Action, e.Row Is order)
+        AddHandler ds.NWOrders1997.NWOrders1997RowChanged, Sub(s, e) note("OrderChanged", e.Action, e.Row Is order)
+        AddHandler ds.NWOrders1997.NWOrders1997RowDeleting, Sub(s, e) note("OrderDeleting", e.Action, e.Row Is order)
+        AddHandler ds.NWOrders1997.NWOrders1997RowDeleted, Sub(s, e) note("OrderDeleted", e.Action, e.Row Is order)
         employee = ds.NWEmployees.NewNWEmployeesRow()
         employee.LastName = "Davolio"
         employee.FirstName = "Nancy"
